@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+
+
+Partial Public Class ComCultureResourcen
+
+End Class
