@@ -1,8 +1,6 @@
 Namespace My.Resources
 
-    Friend Module Resources
-
-        Private resourceCulture As Global.System.Globalization.CultureInfo
+    Partial Friend Module Resources
 
         Friend ReadOnly Property sz01860() As String
             Get
