@@ -43,5 +43,45 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("1257")> _
+        Public ReadOnly Property HostInterfacePort() As Integer
+            Get
+                Return CType(Me("HostInterfacePort"), Integer)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("zalmeno.Device.QS525")> _
+        Public ReadOnly Property HostInterfaceClientID() As String
+            Get
+                Return CType(Me("HostInterfaceClientID"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("QS525-HostInterface")> _
+        Public ReadOnly Property HostInterfacePassphrase() As String
+            Get
+                Return CType(Me("HostInterfacePassphrase"), String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.zalmeno.Device.QStation.My.MySettings
+            Get
+                Return Global.zalmeno.Device.QStation.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
