@@ -40,16 +40,20 @@ Friend NotInheritable Class DialogAnswerer
         ' Mono's message box draws its text itself and keeps it in a field of its own.
         Dim drawn = f.GetType.GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly) _
             .Where(Function(field) field.FieldType Is GetType(String)).Select(Function(field) CStr(field.GetValue(f)))
-        Dim labels = f.Controls.Cast(Of Control).Where(Function(c) Not TypeOf c Is Button AndAlso Not TypeOf c Is TextBox).Select(Function(c) c.Text)
+        Dim labels = f.Controls.Cast(Of Control).Where(Function(c) Not TypeOf c Is Button AndAlso Not IsInput(c)).Select(Function(c) c.Text)
         Dim text As String = String.Join(vbLf, drawn.Concat(labels))
         SyncLock Texts
             Texts.Add(f.Text & vbLf & text)
         End SyncLock
-        For Each box As TextBox In f.Controls.OfType(Of TextBox)()
+        For Each box As TextBox In f.Controls.OfType(Of TextBox)().Where(AddressOf IsInput)
             box.Text = _answer(text)
         Next
         If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.DialogResult = DialogResult.Yes
     End Sub
+
+    Private Shared Function IsInput(ByVal c As Control) As Boolean
+        Return TypeOf c Is TextBox AndAlso Not CType(c, TextBox).ReadOnly
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _stop = True

@@ -201,7 +201,7 @@ Public Class LLReport
 
         ' Report-Vorlagen und temporäre Daten Ordner als Variable setzen
         LL.Variables.Add("Report.Basisordner", _reportPath, LlFieldType.String)
-        LL.Variables.Add("Report.Tempordner", _reportPath, LlFieldType.String)
+        LL.Variables.Add("Report.Tempordner", _reportTempDir, LlFieldType.String)
 
         Dim ordinationString As String = ""
         Dim licenseString As String = ""
