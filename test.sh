@@ -6,7 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build zalmeno.slnx -nologo -v q -clp:ErrorsOnly
-runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+runner="$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 tests="mono $runner tests/bin/Debug/net48/Tests.dll -parallel none -noappdomain"
 mkdir -p out && rm -f out/*.xml
 status=0
