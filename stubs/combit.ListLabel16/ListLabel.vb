@@ -41,18 +41,6 @@ End Class
 
 Public Class AutoDefineNewPageEventArgs
     Inherits EventArgs
-
-    Private ReadOnly _isDesignerPreview As Boolean
-
-    Public Sub New(ByVal isDesignerPreview As Boolean)
-        _isDesignerPreview = isDesignerPreview
-    End Sub
-
-    Public ReadOnly Property IsDesignerPreview As Boolean
-        Get
-            Return _isDesignerPreview
-        End Get
-    End Property
 End Class
 
 ''' <summary>
@@ -101,7 +89,6 @@ Public Class LlCore
 End Class
 
 Public Class ListLabel
-    Implements IDisposable
 
     Public Event AutoDefineNewPage(ByVal sender As Object, ByVal e As AutoDefineNewPageEventArgs)
 
@@ -145,7 +132,7 @@ Public Class ListLabel
         Dim previewPath As String = _core.GetOptionString(LlOptionString.PreviewPredefinedFileName)
         If previewPath.Length = 0 Then Throw New ListLabelException("No preview file name set.")
 
-        RaiseEvent AutoDefineNewPage(Me, New AutoDefineNewPageEventArgs(False))
+        RaiseEvent AutoDefineNewPage(Me, New AutoDefineNewPageEventArgs())
         File.WriteAllText(previewPath, String.Join(vbLf, Listing(projectFile)) & vbLf, Encoding.UTF8)
     End Sub
 
@@ -153,7 +140,7 @@ Public Class ListLabel
     ''' Shows the project, its variables and the bound data in a plain window.
     ''' </summary>
     Public Sub Design()
-        If AutoDesignerPreview Then RaiseEvent AutoDefineNewPage(Me, New AutoDefineNewPageEventArgs(True))
+        If AutoDesignerPreview Then RaiseEvent AutoDefineNewPage(Me, New AutoDefineNewPageEventArgs())
         Using window As New Form, listingBox As New TextBox, closeButton As New Button
             window.Text = "List & Label 16 stand-in: " & AutoProjectType.ToString
             window.Size = New Drawing.Size(700, 500)
@@ -190,9 +177,5 @@ Public Class ListLabel
         End If
         Return lines
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _dataSource = Nothing
-    End Sub
 
 End Class
