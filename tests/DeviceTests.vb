@@ -79,6 +79,53 @@ Public Class DeviceTests
         Assert.True(device.DisconnectDevice())
     End Sub
 
+    ''' <summary>
+    ''' Collects the QS525 worker threads that log something.
+    ''' </summary>
+    Private Class WorkerThreads
+        Inherits TraceListener
+
+        Public ReadOnly Threads As New HashSet(Of Thread)
+
+        Public Overrides Sub Write(ByVal message As String)
+        End Sub
+
+        Public Overrides Sub WriteLine(ByVal message As String)
+            If If(Thread.CurrentThread.Name, "").StartsWith("QS525 worker") Then
+                SyncLock Threads
+                    Threads.Add(Thread.CurrentThread)
+                End SyncLock
+            End If
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub A_worker_that_Disconnect_gave_up_on_stops_after_its_command_even_when_Connect_follows()
+        ' This host takes the request and never answers, so the first worker stays in Initialization.
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Parse("127.0.0.7"), 1257)
+        silent.Start()
+        Dim workers As New WorkerThreads()
+        Trace.Listeners.Add(workers)
+        Dim qs As New QS525()
+        Try
+            qs.IP = "127.0.0.7"
+            Assert.True(qs.Connect())
+            Using request As Net.Sockets.TcpClient = silent.AcceptTcpClient()
+                qs.Disconnect()
+                Assert.True(qs.Connect())
+            End Using
+            silent.Stop()
+            Assert.True(WaitFor(Function() workers.Threads.Count = 2, 5000))
+            ' Both commands fail now; only the worker of the second Connect goes on.
+            Assert.True(WaitFor(Function() workers.Threads.Where(Function(worker) worker.IsAlive).Count() = 1, 3000))
+            Assert.True(qs.AutoPollingActive)
+        Finally
+            Trace.Listeners.Remove(workers)
+            silent.Stop()
+            qs.Disconnect()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Commands_change_what_the_device_state_reports()
         Dim device As ComQS525 = ConnectedDevice(DeviceFixture.MAIN_IP)

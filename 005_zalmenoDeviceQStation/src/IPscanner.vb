@@ -318,10 +318,10 @@ Public Class IPscanner
     ''' <returns>True/False</returns>
     ''' <remarks></remarks>
     Public Shared Function IsPrivateIP(ByVal CheckIP As String) As Boolean
-        ' The input needs a dot and a numeric first octet; otherwise Substring or the conversion
-        ' throws instead of returning False.
+        ' The input needs a dot and numeric first and second octets; otherwise Substring or the
+        ' conversion throws instead of returning False.
         Dim oct1 As Integer = CType(CheckIP.Substring(0, CheckIP.IndexOf(".")), Integer)
-        Dim oct2 As Integer = CType(CheckIP.Substring(CheckIP.IndexOf(".") + 1).Substring(0, CheckIP.IndexOf(".")), Integer)
+        Dim oct2 As Integer = CType(CheckIP.Split(".")(1), Integer)
         ' Recognizes the private ranges 10.x.x.x, 172.16.x.x to 172.31.x.x and 192.168.x.x.
         ' Everything else, including loopback, returns False.
         Select Case oct1
@@ -353,9 +353,9 @@ Public Class IPscanner
                 Dim props As System.Net.NetworkInformation.IPInterfaceProperties = netwInterface.GetIPProperties()
 
                 strOutput = strOutput & netwInterface.Description & vbCrLf
-                strOutput = strOutput & "  DNS suffix................................. :{0} " & props.DnsSuffix & vbCrLf
-                strOutput = strOutput & "  DNS enabled ............................. : {0} " & props.IsDnsEnabled.ToString & vbCrLf
-                strOutput = strOutput & "  Dynamically configured DNS .............. : {0}" & props.IsDynamicDnsEnabled.ToString & vbCrLf
+                strOutput = strOutput & String.Format("  DNS suffix................................. :{0} ", props.DnsSuffix) & vbCrLf
+                strOutput = strOutput & String.Format("  DNS enabled ............................. : {0} ", props.IsDnsEnabled.ToString) & vbCrLf
+                strOutput = strOutput & String.Format("  Dynamically configured DNS .............. : {0}", props.IsDynamicDnsEnabled.ToString) & vbCrLf
 
                 strOutput = strOutput & vbCrLf
             Next
@@ -635,8 +635,9 @@ Public Class IPscanner
             lst.Clear()
 
         Catch ex As Exception
-            ' On any exception a message box is shown, Finished is not raised and the initial
-            ' False is returned.
+            ' On any exception a message box is shown, Finished is not raised and True (aborted)
+            ' is returned.
+            aborted = True
             MsgBox(ex.Message)
         End Try
         Return aborted

@@ -61,6 +61,7 @@ Public Class PingWaiter
             ' Set on success, failure and exceptions alike; Response tells whether the address
             ' answered.
             _ready = True
+            ping.Dispose()
         End Try
     End Sub
     Private Sub ResolveHostName()

@@ -353,8 +353,9 @@ Public MustInherit Class QStation
         While True
             ProcessNextCommand()
             ' The abort flag is checked only after ProcessNextCommand, so one more command can
-            ' run after Disconnect sets it.
-            If _abortWorker = True Then Exit While
+            ' run after Disconnect sets it. A worker that Disconnect has dropped stops here too,
+            ' even when a later Connect has cleared the flag for its new worker.
+            If _abortWorker = True OrElse _worker IsNot Thread.CurrentThread Then Exit While
             If Not _workerSkipTimeout Then
                 Thread.Sleep(_workerTimeout)
             Else
