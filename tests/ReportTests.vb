@@ -188,6 +188,7 @@ Public Class ReportTests
         Using dialogs As New DialogAnswerer()
             report.design(LLReport.LLReportType.PatientPriorityClasses)
             Assert.Equal(1, dialogs.Texts.Count)
+            Assert.Contains("Project: priotest.lst", dialogs.Texts(0))
             Assert.Contains("Table ReportGTPrioritaeten (4 rows)", dialogs.Texts(0))
             Assert.Contains("Kopfdaten.PatientenStammdaten = Herrn", dialogs.Texts(0))
         End Using

@@ -525,6 +525,7 @@ Public Class LLReport
                 Next j
             Next i
             bmp.Save(bmpFilePath, System.Drawing.Imaging.ImageFormat.Png)
+            bmp.Dispose()
 
         Catch ex As Exception
             Throw
@@ -582,7 +583,8 @@ Public Class LLReport
             LL.SetDataBinding(Nothing, "")
             LL.AutoProjectType = LlProject.List Or LlProject.FileAlsoNew
             LL.AutoDesignerPreview = True
-            LL.AutoProjectFile = _reportPath
+            ' The template of the report type (values 1 to 3); None leaves the template folder.
+            LL.AutoProjectFile = FileIO.FileSystem.CombinePath(_reportPath, Choose(reportType, "energiestatus.lst", "priotest.lst", "vektorinterpretation.lst"))
 
             Select Case reportType
                 Case LLReportType.PatientEnergyState        ' Energiestatus Fortschrittsdiagramm
@@ -681,22 +683,25 @@ Public Class LLReport
                             ' The priority preview file becomes the base document that the energy
                             ' pages are appended to.
                             prioClassesFile = New PreviewFile(FileIO.FileSystem.CombinePath(_reportTempDir, _printOutFileName), False)
-                            ' The energy report is written to "temp1" so it does not overwrite the
-                            ' priority preview that it gets appended to.
-                            If (createReportPreview(LLReportType.PatientEnergyState, "temp1")) Then
-                                ' append-file nur als pdf erzeugen wenn es effektiv Daten gibt
-                                If _cntEnergyStateDataRows > 0 Then
-                                    If File.Exists(FileIO.FileSystem.CombinePath(_reportTempDir, "temp1.ll")) Then
-                                        energyStateFile = New PreviewFile(FileIO.FileSystem.CombinePath(_reportTempDir, "temp1"), True)
-                                        prioClassesFile.Append(energyStateFile)
-                                        energyStateFile.Dispose()
+                            ' Using closes the preview files also when Append or ConvertTo throws.
+                            Using prioClassesFile
+                                ' The energy report is written to "temp1" so it does not overwrite the
+                                ' priority preview that it gets appended to.
+                                If (createReportPreview(LLReportType.PatientEnergyState, "temp1")) Then
+                                    ' append-file nur als pdf erzeugen wenn es effektiv Daten gibt
+                                    If _cntEnergyStateDataRows > 0 Then
+                                        If File.Exists(FileIO.FileSystem.CombinePath(_reportTempDir, "temp1.ll")) Then
+                                            energyStateFile = New PreviewFile(FileIO.FileSystem.CombinePath(_reportTempDir, "temp1"), True)
+                                            Using energyStateFile
+                                                prioClassesFile.Append(energyStateFile)
+                                            End Using
+                                        End If
                                     End If
                                 End If
-                            End If
-                            ' The conversion runs even if the energy report failed or was skipped,
-                            ' as long as the priority preview exists.
-                            prioClassesFile.ConvertTo(pdfReportPath)
-                            prioClassesFile.Dispose()
+                                ' The conversion runs even if the energy report failed or was skipped,
+                                ' as long as the priority preview exists.
+                                prioClassesFile.ConvertTo(pdfReportPath)
+                            End Using
                         End If
                     End If
 
@@ -712,8 +717,9 @@ Public Class LLReport
                         If File.Exists(FileIO.FileSystem.CombinePath(_reportTempDir, _printOutFileName & ".ll")) Then
                             Dim llPf As PreviewFile
                             llPf = New PreviewFile(FileIO.FileSystem.CombinePath(_reportTempDir, _printOutFileName))
-                            llPf.ConvertTo(pdfReportPath)
-                            llPf.Dispose()
+                            Using llPf
+                                llPf.ConvertTo(pdfReportPath)
+                            End Using
                         End If
                     End If
 
@@ -729,8 +735,9 @@ Public Class LLReport
                         If File.Exists(FileIO.FileSystem.CombinePath(_reportTempDir, _printOutFileName & ".ll")) Then
                             Dim llPf As PreviewFile
                             llPf = New PreviewFile(FileIO.FileSystem.CombinePath(_reportTempDir, _printOutFileName))
-                            llPf.ConvertTo(pdfReportPath)
-                            llPf.Dispose()
+                            Using llPf
+                                llPf.ConvertTo(pdfReportPath)
+                            End Using
                         End If
                     End If
 
