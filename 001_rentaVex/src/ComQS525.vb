@@ -39,7 +39,7 @@ Public Class ComQS525
 #End Region
 
 #Region "General event handler"
-    Private Sub app_Exception(sender As Object, e As UnhandledExceptionEventArgs)
+    Private Shared Sub app_Exception(sender As Object, e As UnhandledExceptionEventArgs)
         MsgBox(e.ExceptionObject.ToString(), , My.Resources.MessageTitleDefault)
     End Sub
 #End Region
@@ -52,8 +52,9 @@ Public Class ComQS525
         ' configured language.
         SetCulture(appcfg.Language)
         appcfg = Nothing
-        ' Shows a message box for any unhandled exception in the AppDomain. The handler is
-        ' registered once per constructed instance.
+        ' Shows a message box for any unhandled exception in the AppDomain. The handler is shared,
+        ' so it is registered once for all instances and holds none of them.
+        RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf app_Exception
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf app_Exception
 
         _qs525 = New QS525
