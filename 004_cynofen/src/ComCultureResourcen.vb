@@ -1,3 +1,6 @@
+Option Strict Off
+Option Explicit On
+
 <ComClass()>
 Partial Public Class ComCultureResourcen
     ''' <summary>

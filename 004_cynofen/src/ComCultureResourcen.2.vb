@@ -1,7 +1,0 @@
-Option Strict Off
-Option Explicit On
-
-
-Partial Public Class ComCultureResourcen
-
-End Class
