@@ -513,7 +513,7 @@ Public Class QS525
     ''' call that throws is tried again retryCount times before it counts as NetworkError.
     ''' </summary>
     Protected Overrides Function ProcessCommand(ByVal cmd As commandEx) As CommandResult
-        Dim code As CommandCode = CType(cmd.d, CommandCode)
+        Dim code As CommandCode = CType(cmd.code, CommandCode)
         If code <> CommandCode.Initialization AndAlso code <> CommandCode.Authentication AndAlso Not Connected Then
             Return CommandResult.ConnectionStateError
         End If
@@ -571,27 +571,27 @@ Public Class QS525
             Case CommandCode.Initialization
                 Dim answer As New InitResponseData
                 rc = _service.Initialization(CType(cmd.Data, InitCommandData).ClientID, answer.DeviceType, answer.DeviceSerial, answer.VersionSW, answer.VersionFW, answer.FunctionType, answer.SelfTest, answer.HostName, answer.Culture, answer.DeviceRnd, answer.Placebo)
-                If rc = 0 Then
+                If rc = HostInterfaceCodes.OK Then
                     _initData = answer
                     _selfTest = answer.SelfTest
                     _functionType = answer.FunctionType
                     _versionProgram = answer.VersionSW
                     _deviceTypeName = answer.DeviceType
                 End If
-                Return New ResponseEx(cmd.d, rc, answer)
+                Return New ResponseEx(cmd.code, rc, answer)
             Case CommandCode.Authentication
                 Dim token As String = ""
                 rc = _service.Authentication(CType(cmd.Data, AuthCommandData).Passwd, token)
-                If rc = 0 Then _sessionToken = token
+                If rc = HostInterfaceCodes.OK Then _sessionToken = token
             Case CommandCode.DeviceState
                 Dim s As New StatusResponseData
                 rc = _service.DeviceState(CType(cmd.Data, BasicCommandData).SessionToken, s.ApplicatorsP, s.ApplicatorsH, s.ApplicatorsA, s.ApplicatorsD, s.ApplicatorFieldStrength, s.AmpWeight, s.AmpPotency, s.AmpHe, s.SamplePresent, s.SignalOutput, s.Placebo, s.Volume, s.AmpSystemState)
-                If rc = 0 Then
+                If rc = HostInterfaceCodes.OK Then
                     Dim changed As Boolean = Not StatusEquals(_statusData, s)
                     _statusData = s
                     If changed Then RaiseEvent DeviceStateChanged(Me, EventArgs.Empty)
                 End If
-                Return New ResponseEx(cmd.d, rc, s)
+                Return New ResponseEx(cmd.code, rc, s)
             Case CommandCode.StartSample
                 Dim d As StartSampleCommandData = CType(cmd.Data, StartSampleCommandData)
                 rc = _service.StartSample(d.SessionToken, d.SampleLength, d.SampleData, d.SampleFormat, d.OutputMode, d.Duration, d.Countdown)
@@ -619,8 +619,8 @@ Public Class QS525
                 Dim d As GetAmpSampleCommandData = CType(cmd.Data, GetAmpSampleCommandData)
                 Dim answer As New GetAmpSampleResponseData
                 rc = _service.GetAmpSample(d.SessionToken, d.Potency, d.Duration, d.Format, answer.Length, answer.Data)
-                If rc = 0 Then _ampSampleData = answer
-                Return New ResponseEx(cmd.d, rc, answer)
+                If rc = HostInterfaceCodes.OK Then _ampSampleData = answer
+                Return New ResponseEx(cmd.code, rc, answer)
             Case CommandCode.SetDeviceName
                 Dim d As SetDeviceNameCommandData = CType(cmd.Data, SetDeviceNameCommandData)
                 rc = _service.SetDeviceName(d.SessionToken, d.HostName)
@@ -642,7 +642,7 @@ Public Class QS525
                 Dim d As SetAmpHECommandData = CType(cmd.Data, SetAmpHECommandData)
                 rc = _service.SetAmpHE(d.SessionToken, d.Status)
         End Select
-        Return New Response(cmd.d, rc)
+        Return New Response(cmd.code, rc)
     End Function
 
     Private Shared Function StatusEquals(ByVal a As StatusResponseData, ByVal b As StatusResponseData) As Boolean

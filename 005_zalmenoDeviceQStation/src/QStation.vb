@@ -7,8 +7,8 @@ Public MustInherit Class QStation
 
 #Region " - - Command/Response - -"
     Public Enum CommandResult As Integer
-        OK = 0&
-        Failed = 1&
+        OK = 0
+        Failed = 1
         ''' <summary>
         ''' Implicit values follow on from Failed: NetworkError = 2, ConnectionStateError = 3,
         ''' SessionError = 4.
@@ -19,14 +19,14 @@ Public MustInherit Class QStation
     End Enum
 
     Protected Class command
-        Public Const DEFAULT_RETRYCOUNT As Integer = 2&
+        Public Const DEFAULT_RETRYCOUNT As Integer = 2
         Private _cmdCode As Byte
         Private _retryCount As Integer
         Public Sub New(ByVal cmdCode As Byte)
             _cmdCode = cmdCode
             _retryCount = DEFAULT_RETRYCOUNT
         End Sub
-        Public Property d() As Byte
+        Public Property code() As Byte
             Get
                 Return _cmdCode
             End Get
@@ -263,7 +263,7 @@ Public MustInherit Class QStation
                 End If
             End If
         Catch ex As Exception
-            LogDebug("Network Ping Exception: " & ex.Message.ToString)
+            LogDebug("Network Ping Exception: " & ex.Message)
             res = False
         End Try
         Return res
@@ -295,7 +295,7 @@ Public MustInherit Class QStation
                 End If
             Loop While nrTries <= retry
         Catch ex As Exception
-            LogDebug("Network Ping Exception: " & ex.Message.ToString)
+            LogDebug("Network Ping Exception: " & ex.Message)
             res = False
         End Try
         Return res
@@ -313,7 +313,7 @@ Public MustInherit Class QStation
                     _abortWorker = False
                     _workerSkipTimeout = False
                     _worker = New System.Threading.Thread(AddressOf workloop)
-                    _worker.Name = Me.GetType.Name & " worker " & _deviceIP.ToString
+                    _worker.Name = Me.GetType.Name & " worker " & _deviceIP
                     _worker.Start()
 
                     Return True
@@ -321,7 +321,7 @@ Public MustInherit Class QStation
                     SetLastError = DeviceControlError.NetworkPingFailed
                     ' Thrown inside the Try, so the Catch below handles it: it is logged and
                     ' Connect returns False without a message box.
-                    Throw New System.Net.NetworkInformation.PingException("Error connect device: Device with IP: " & Me.IP.ToString & " is not available on network!")
+                    Throw New System.Net.NetworkInformation.PingException("Error connect device: Device with IP: " & Me.IP & " is not available on network!")
                 End If
             Catch ex As Exception
                 ' When the ping failed, NetworkPingFailed is already stored, so Common is
