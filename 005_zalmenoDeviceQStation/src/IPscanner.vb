@@ -1,5 +1,5 @@
 Imports System.Net.Sockets
-Imports system.Net.Dns
+Imports System.Net.Dns
 Imports System.Net
 
 ''' <summary>
@@ -80,9 +80,8 @@ Public Class IPscanner
                 Dim properties_IPv4() As NetworkAdapterProperties
                 Dim np, cnt As Integer
                 Dim np_IPv4 As NetworkAdapterProperties
-                ' Nothing is 0 for Long; the value is only read after the first private adapter
-                ' has set it.
-                Dim bytesIN As Long = Nothing
+                ' Only read after the first private adapter has set it.
+                Dim bytesIN As Long = 0
                 np = -1
 
                 For cnt = 0 To properties.Count - 1
@@ -117,7 +116,7 @@ Public Class IPscanner
                     Dim i, cnt2 As Integer
                     ' Starts at 0 so the first copied adapter lands at index 1, after the busiest
                     ' one.
-                    i = Nothing
+                    i = 0
                     For cnt2 = 0 To properties.Count - 1
                         If Not cnt2 = np Then
                             i = i + 1
@@ -148,8 +147,8 @@ Public Class IPscanner
             If Not _activeNetadapters Is Nothing Then
                 Return _activeNetadapters.Count
             End If
-            ' Nothing as Integer is 0 when no adapters were detected.
-            Return Nothing
+            ' 0 when no adapters were detected.
+            Return 0
         End Get
     End Property
 
@@ -273,12 +272,12 @@ Public Class IPscanner
         ' A Nothing argument throws here rather than returning False.
         If ipAddress.Length = 0 Then Return False
 
-        Dim d() As String = ipAddress.Split(".")
-        If d.Count <> 4 Then Return False
+        Dim octets() As String = ipAddress.Split(".")
+        If octets.Count <> 4 Then Return False
 
         Dim i, cnt As Integer
         For cnt = 0 To 3
-            If Int32.TryParse(d(cnt), i) Then
+            If Int32.TryParse(octets(cnt), i) Then
                 If Not (i >= 0 And i <= 255) Then Return False
                 ' The first octet must be 1 to 223, so 0.x.x.x and multicast or reserved addresses
                 ' from 224 upward are rejected.
@@ -377,9 +376,9 @@ Public Class IPscanner
     Public Shared Function GetNetworkadapters(Optional ByVal onlyActiveAdapters As Boolean = True) _
                 As System.Net.NetworkInformation.NetworkInterface()
 
-        Dim _networkadapters() As System.Net.NetworkInformation.NetworkInterface
+        Dim activeAdapters() As System.Net.NetworkInformation.NetworkInterface
         Dim adapters() As System.Net.NetworkInformation.NetworkInterface = Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
-        _networkadapters = Nothing
+        activeAdapters = Nothing
 
         ' Get properties only for active adapters
         If Not onlyActiveAdapters Then
@@ -398,19 +397,19 @@ Public Class IPscanner
                         ' The first match creates the array, later matches grow it by one. With no
                         ' match the function returns Nothing, not an empty array.
                         If cntAdapter = 0 Then
-                            ReDim _networkadapters(cntAdapter)
+                            ReDim activeAdapters(cntAdapter)
                         Else
-                            ReDim Preserve _networkadapters(cntAdapter)
+                            ReDim Preserve activeAdapters(cntAdapter)
                         End If
 
-                        _networkadapters(cntAdapter) = NetAdapter
+                        activeAdapters(cntAdapter) = NetAdapter
                         cntAdapter = cntAdapter + 1
                     End If
 
                 Next
             End If
         End If
-        Return _networkadapters
+        Return activeAdapters
     End Function
 
 
