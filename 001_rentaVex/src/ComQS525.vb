@@ -90,8 +90,8 @@ Public Class ComQS525
 
 #Region "Device search"
     Public Function AutoResearchIP(Optional showHostInfo As Boolean = False) As String
-        Dim IP As String = "" 'result for search
-        Dim intSerial As Integer
+        Dim foundIP As String = "" 'result for search
+        Dim adapterIndex As Integer
         Dim hostInterfaceErr As zalmeno.Device.QStation.QStation.HostInterfaceCodes
 
         'Interrupt threads
@@ -122,12 +122,12 @@ Public Class ComQS525
                                     My.Resources.MessageSelectAdapter2, My.Resources.MessageTitleSelectAdapter, "1")
             ' A cancelled dialog returns "", and non-numeric or out-of-range input is ignored, so
             ' the scanner keeps its own default adapter. Input "2" selects index 1.
-            If strInput.Length > 0 AndAlso Integer.TryParse(strInput, intSerial) Then
+            If strInput.Length > 0 AndAlso Integer.TryParse(strInput, adapterIndex) Then
                 'decrease input by 1 because array index base 0
-                intSerial -= 1
+                adapterIndex -= 1
 
-                If intSerial >= 0 And intSerial <= UBound(activeAdapters) Then
-                    _ipscan.SetDefinedNetadapter(intSerial)
+                If adapterIndex >= 0 And adapterIndex <= UBound(activeAdapters) Then
+                    _ipscan.SetDefinedNetadapter(adapterIndex)
                 End If
             End If
         End If
@@ -143,7 +143,7 @@ Public Class ComQS525
                 ' Local valid IP:Port found
 
                 Dim exit_ipsearch As Boolean = False
-                Dim strSql As String = ""
+                Dim detectedSerial As String = ""
                 Dim strIPList As String = ""
 
                 If showHostInfo Then
@@ -163,7 +163,7 @@ Public Class ComQS525
 
                 'If more than one Device Host is in the list, request user for the serialnumber specific one
                 If _qs525.Connected Then
-                    IP = _qs525.IP
+                    foundIP = _qs525.IP
                     exit_ipsearch = True
                 Else
                     If Not exit_ipsearch Then
@@ -172,29 +172,30 @@ Public Class ComQS525
                         Dim serverSN As String = InputBox(My.Resources.MessageAskDeviceSerial, My.Resources.MessageTitleDefault)
                         RaiseEvent SearchProgessChanged(80)
 
-                        ' strSql receives the serial reported by the detected host and
-                        ' hostInterfaceErr receives the status. 0 means found, -1 falls through to
-                        ' the not-found message, and any other value is shown as an error code.
-                        strSql = _qs525.AutoDetectConnection(_ipscan.ResponseList, hostInterfaceErr, serverSN)
+                        ' detectedSerial receives the serial reported by the detected host and
+                        ' hostInterfaceErr receives the status. OK means found, Undefined falls
+                        ' through to the not-found message, and any other value is shown as an
+                        ' error code.
+                        detectedSerial = _qs525.AutoDetectConnection(_ipscan.ResponseList, hostInterfaceErr, serverSN)
                         RaiseEvent SearchProgessChanged(100)
 
-                        If hostInterfaceErr = 0 Then
+                        If hostInterfaceErr = QS525.HostInterfaceCodes.OK Then
                             'Searching HI Server is OK
                             If serverSN.Length > 0 Then
                                 ' Case-insensitive: "ab12" entered matches "AB12" reported. A
                                 ' mismatch is still accepted as found, but the user is told both
                                 ' serials.
-                                If strSql.ToUpper = serverSN.ToUpper Then
-                                    MsgBox(My.Resources.MessageSearchDeviceOK1 & " '" & strSql & "' " & My.Resources.MessageSearchDeviceOK2 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceOK3, , My.Resources.MessageTitleDefault)
+                                If detectedSerial.ToUpper = serverSN.ToUpper Then
+                                    MsgBox(My.Resources.MessageSearchDeviceOK1 & " '" & detectedSerial & "' " & My.Resources.MessageSearchDeviceOK2 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceOK3, , My.Resources.MessageTitleDefault)
                                 Else
-                                    MsgBox(My.Resources.MessageSearchDeviceOKSerialFault1 & " '" & serverSN & "' " & My.Resources.MessageSearchDeviceOKSerialFault2 & " '" & strSql & "' " & My.Resources.MessageSearchDeviceOKSerialFault3 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceOKSerialFault4, , My.Resources.MessageTitleDefault)
+                                    MsgBox(My.Resources.MessageSearchDeviceOKSerialFault1 & " '" & serverSN & "' " & My.Resources.MessageSearchDeviceOKSerialFault2 & " '" & detectedSerial & "' " & My.Resources.MessageSearchDeviceOKSerialFault3 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceOKSerialFault4, , My.Resources.MessageTitleDefault)
                                 End If
                             Else
-                                MsgBox(My.Resources.MessageSearchDeviceOK1 & " '" & strSql & "' " & My.Resources.MessageSearchDeviceOK2 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceOK3, , My.Resources.MessageTitleDefault)
+                                MsgBox(My.Resources.MessageSearchDeviceOK1 & " '" & detectedSerial & "' " & My.Resources.MessageSearchDeviceOK2 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceOK3, , My.Resources.MessageTitleDefault)
                             End If
                             exit_ipsearch = True
-                            IP = _qs525.IP
-                        ElseIf hostInterfaceErr <> -1 Then
+                            foundIP = _qs525.IP
+                        ElseIf hostInterfaceErr <> QS525.HostInterfaceCodes.Undefined Then
                             'Searching has problems with HI Server
                             If serverSN.Length > 0 Then
                                 MsgBox(My.Resources.MessageSearchDeviceError1 & " ('" & CInt(hostInterfaceErr).ToString & "') " & My.Resources.MessageSearchDeviceError2 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceError3 & " " & My.Resources.MessageSearchDeviceError4, , My.Resources.MessageTitleDefault)
@@ -202,7 +203,7 @@ Public Class ComQS525
                                 MsgBox(My.Resources.MessageSearchDeviceError1 & " ('" & CInt(hostInterfaceErr).ToString & "') " & My.Resources.MessageSearchDeviceError2 & " '" & _qs525.IP & "' " & My.Resources.MessageSearchDeviceError3, , My.Resources.MessageTitleDefault)
                             End If
                             exit_ipsearch = True
-                            IP = _qs525.IP
+                            foundIP = _qs525.IP
                         End If
                     End If
                 End If
@@ -223,7 +224,7 @@ Public Class ComQS525
 
         ' Empty when no adapter had an IP, the scan did not finish, the user declined, or no host
         ' was found.
-        Return IP
+        Return foundIP
 
     End Function
 
@@ -584,8 +585,8 @@ Public Class ComQS525
         Try
             ' These defaults are always overwritten or abandoned by an exception. They only give
             ' the variables a value.
-            Dim myFormatAS As QS525.OutputSampleDataFormat = 0
-            Dim myModeAS As QS525.SampleOutputMode = 1
+            Dim myFormatAS As QS525.OutputSampleDataFormat = QS525.OutputSampleDataFormat.fmt44100Hz_mono_signed16bit
+            Dim myModeAS As QS525.SampleOutputMode = QS525.SampleOutputMode.Therapy
             ' Validation uses QS525's own enums, not the ones declared in this class. Those must
             ' stay identical for COM callers' values to pass.
             If [Enum].IsDefined(GetType(QS525.OutputSampleDataFormat), format) = False Then
@@ -603,9 +604,8 @@ Public Class ComQS525
             Return _qs525.StartSample(data, myFormatAS, myModeAS, duration, countdown)
         Catch ex As Exception
             MsgBox(ex.Message)
-            ' 1 equals CommandResult.Failed. Invalid arguments are reported by message box rather
-            ' than thrown to the COM caller.
-            Return 1
+            ' Invalid arguments are reported by message box rather than thrown to the COM caller.
+            Return CommandResult.Failed
         End Try
     End Function
 
@@ -650,19 +650,17 @@ Public Class ComQS525
     End Enum
 
     Public Function SetMainApplicators(activeStateGroupP As Boolean, activeStateGroupH As Boolean, activeStateGroupA As Boolean) As Integer
-        Dim gA, gB, gC As Byte
-        ' The P, H and A flags map to gC, gB and gA and are passed in that order, matching the P,
-        ' H, A parameter order.
-        If activeStateGroupP Then : gC = 1 : Else : gC = 0 : End If
-        If activeStateGroupH Then : gB = 1 : Else : gB = 0 : End If
-        If activeStateGroupA Then : gA = 1 : Else : gA = 0 : End If
-        Return _qs525.SetMainApplicators(gC, gB, gA)
+        Dim groupP, groupH, groupA As Byte
+        If activeStateGroupP Then : groupP = 1 : Else : groupP = 0 : End If
+        If activeStateGroupH Then : groupH = 1 : Else : groupH = 0 : End If
+        If activeStateGroupA Then : groupA = 1 : Else : groupA = 0 : End If
+        Return _qs525.SetMainApplicators(groupP, groupH, groupA)
     End Function
 
     Public Function SetDrinkApplicator(activeStateGroupD As Boolean) As Integer
-        Dim gD As Byte
-        If activeStateGroupD Then : gD = 1 : Else : gD = 0 : End If
-        Return _qs525.SetDrinkApplicator(gD)
+        Dim groupD As Byte
+        If activeStateGroupD Then : groupD = 1 : Else : groupD = 0 : End If
+        Return _qs525.SetDrinkApplicator(groupD)
     End Function
 
 #End Region
@@ -688,7 +686,7 @@ Public Class ComQS525
             Return _qs525.SetFieldStrength(myFieldQS525)
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return 1
+            Return CommandResult.Failed
         End Try
     End Function
 #End Region
@@ -718,7 +716,7 @@ Public Class ComQS525
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return 1
+            Return CommandResult.Failed
         End Try
     End Function
 #End Region
@@ -772,7 +770,7 @@ Public Class ComQS525
             Return _qs525.SetAmp(myWeight, myPotency)
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return 1
+            Return CommandResult.Failed
         End Try
     End Function
 
@@ -804,7 +802,7 @@ Public Class ComQS525
             Return _qs525.GetAmpSample(myPotency, duration, myFormat)
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return 1
+            Return CommandResult.Failed
 
         End Try
     End Function
