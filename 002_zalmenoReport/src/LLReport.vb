@@ -607,18 +607,18 @@ Public Class LLReport
                 Case LLReportType.PatientPriorityClasses        ' Prioritätentest
                     Dim daPat As ReportPatientData = New ReportPatientData(DatabaseFilePath, SystemDatabaseFilePath)
 
-                    Dim priojDat As DataSet = daPat.GetPrioritaetenKlassenDetails()
+                    Dim priotestDat As DataSet = daPat.GetPrioritaetenKlassenDetails()
 
-                    If Not priojDat Is Nothing Then
+                    If Not priotestDat Is Nothing Then
                         ' The designer preview also needs the priority chart bitmaps on disk.
-                        If (CreatePrioClassChartBitmaps(priojDat.Tables("ReportGTPrioritaeten"))) Then
-                            LL.SetDataBinding(priojDat, "")
+                        If (CreatePrioClassChartBitmaps(priotestDat.Tables("ReportGTPrioritaeten"))) Then
+                            LL.SetDataBinding(priotestDat, "")
                             LL.Design()
                         End If
-                        priojDat.Dispose()
+                        priotestDat.Dispose()
                     End If
 
-                    priojDat = Nothing
+                    priotestDat = Nothing
                     daPat = Nothing
 
                 Case LLReportType.PatientVectors            ' Vektorinterpretation
@@ -641,7 +641,7 @@ Public Class LLReport
                 MsgBox(My.Resources.MessageTypeInfoText & ": " & ex.Message & ControlChars.CrLf & ex.Source.ToString() & _
                  ControlChars.CrLf & My.Resources.MessageLLException, MsgBoxStyle.Information, My.Resources.MessageTitleText)
             Else
-                MsgBox(My.Resources.MessageTypeExceptionText & ": " & ex.Message.ToString() & ControlChars.CrLf & _
+                MsgBox(My.Resources.MessageTypeExceptionText & ": " & ex.Message & ControlChars.CrLf & _
                     ex.Source.ToString() & ControlChars.CrLf & My.Resources.MessageReportCreationException, _
                     MsgBoxStyle.Exclamation, My.Resources.MessageTitleText)
             End If
@@ -756,12 +756,12 @@ Public Class LLReport
                  ControlChars.CrLf & My.Resources.MessageLLException, MsgBoxStyle.Information, My.Resources.MessageTitleText)
             ElseIf (TypeOf (ex) Is FileNotFoundException) Or TypeOf (ex) Is DirectoryNotFoundException Then
                 ' Ordner nicht gefunden, keine Berichte gespeichert
-                MsgBox(My.Resources.MessageTypeErrorText & ": " & ex.Message.ToString(), MsgBoxStyle.Exclamation, My.Resources.MessageTitleText)
+                MsgBox(My.Resources.MessageTypeErrorText & ": " & ex.Message, MsgBoxStyle.Exclamation, My.Resources.MessageTitleText)
             ElseIf TypeOf (ex) Is System.IO.IOException Then
-                MsgBox(My.Resources.MessageTypeExceptionText & ": " & ex.Message.ToString() & ControlChars.CrLf & _
+                MsgBox(My.Resources.MessageTypeExceptionText & ": " & ex.Message & ControlChars.CrLf & _
                     My.Resources.MessageReportCreationException, MsgBoxStyle.Exclamation, My.Resources.MessageTitleText)
             Else
-                MsgBox(My.Resources.MessageTypeExceptionText & ": " & ex.Message.ToString() & ControlChars.CrLf & _
+                MsgBox(My.Resources.MessageTypeExceptionText & ": " & ex.Message & ControlChars.CrLf & _
                     ex.Source.ToString(), MsgBoxStyle.Exclamation, My.Resources.MessageTitleText)
             End If
         End Try
@@ -786,9 +786,9 @@ Public Class LLReport
 
             Select Case reportType
                 Case LLReportType.PatientEnergyState        ' Energiestatus Fortschrittsdiagramm
-                    Dim energiestatusTitle As String = FileIO.FileSystem.CombinePath(_reportPath, "energiestatus.lst")
-                    If (Not FileIO.FileSystem.FileExists(energiestatusTitle)) Then
-                        Throw New FileNotFoundException(energiestatusTitle & " " & My.Resources.MessageLLReportFileNotFoundException)
+                    Dim energiestatusProjectFile As String = FileIO.FileSystem.CombinePath(_reportPath, "energiestatus.lst")
+                    If (Not FileIO.FileSystem.FileExists(energiestatusProjectFile)) Then
+                        Throw New FileNotFoundException(energiestatusProjectFile & " " & My.Resources.MessageLLReportFileNotFoundException)
                     End If
                     Dim daPat As ReportPatientData = New ReportPatientData(DatabaseFilePath, SystemDatabaseFilePath)
 
@@ -809,7 +809,7 @@ Public Class LLReport
                             LL.Core.LlSetOptionString(LlOptionString.PreviewPredefinedFileName, patFileName)
                             ' Silent output with no box, so no dialog or progress window appears
                             ' while the preview file is written.
-                            LL.Print(LlProject.List, energiestatusTitle, False, LlPrintMode.OutputSilent, LlBoxType.NoBox, "", False)
+                            LL.Print(LlProject.List, energiestatusProjectFile, False, LlPrintMode.OutputSilent, LlBoxType.NoBox, "", False)
                             createReportPreview = True
                             energiestatusDat.Dispose()
                         End If
@@ -819,38 +819,36 @@ Public Class LLReport
                     End If
 
                 Case LLReportType.PatientPriorityClasses        ' Prioritätentest
-                    ' Title
-                    Dim priojTitle As String = FileIO.FileSystem.CombinePath(_reportPath, "priotest.lst")
-                    If (Not FileIO.FileSystem.FileExists(priojTitle)) Then
-                        Throw New FileNotFoundException(priojTitle & " " & My.Resources.MessageLLReportFileNotFoundException)
+                    Dim priotestProjectFile As String = FileIO.FileSystem.CombinePath(_reportPath, "priotest.lst")
+                    If (Not FileIO.FileSystem.FileExists(priotestProjectFile)) Then
+                        Throw New FileNotFoundException(priotestProjectFile & " " & My.Resources.MessageLLReportFileNotFoundException)
                     End If
 
                     ' Daten auslesen
                     Dim daPat As ReportPatientData = New ReportPatientData(DatabaseFilePath, SystemDatabaseFilePath)
 
-                    Dim priojDat As DataSet = daPat.GetPrioritaetenKlassenDetails()
+                    Dim priotestDat As DataSet = daPat.GetPrioritaetenKlassenDetails()
 
-                    If Not priojDat Is Nothing Then
+                    If Not priotestDat Is Nothing Then
                         ' The chart bitmaps must exist before printing, because the template loads
                         ' them through the Chart paths.
-                        If (CreatePrioClassChartBitmaps(priojDat.Tables("ReportGTPrioritaeten"))) Then
-                            LL.SetDataBinding(priojDat)
+                        If (CreatePrioClassChartBitmaps(priotestDat.Tables("ReportGTPrioritaeten"))) Then
+                            LL.SetDataBinding(priotestDat)
                             LL.ExportOptions.Clear()
                             LL.Core.LlSetOptionString(LlOptionString.PreviewPredefinedFileName, patFileName)
-                            LL.Print(LlProject.List, priojTitle, False, LlPrintMode.OutputSilent, LlBoxType.NoBox, "", False)
+                            LL.Print(LlProject.List, priotestProjectFile, False, LlPrintMode.OutputSilent, LlBoxType.NoBox, "", False)
                             createReportPreview = True
                         End If
-                        priojDat.Dispose()
+                        priotestDat.Dispose()
                     End If
 
-                    priojDat = Nothing
+                    priotestDat = Nothing
                     daPat = Nothing
 
                 Case LLReportType.PatientVectors            ' Vektorinterpretation
-                    ' Title
-                    Dim vectorInterpreatationTitle As String = FileIO.FileSystem.CombinePath(_reportPath, "vektorinterpretation.lst")
-                    If (Not FileIO.FileSystem.FileExists(vectorInterpreatationTitle)) Then
-                        Throw New FileNotFoundException(vectorInterpreatationTitle & " " & My.Resources.MessageLLReportFileNotFoundException)
+                    Dim vectorProjectFile As String = FileIO.FileSystem.CombinePath(_reportPath, "vektorinterpretation.lst")
+                    If (Not FileIO.FileSystem.FileExists(vectorProjectFile)) Then
+                        Throw New FileNotFoundException(vectorProjectFile & " " & My.Resources.MessageLLReportFileNotFoundException)
                     End If
 
                     ' Daten auslesen
@@ -862,7 +860,7 @@ Public Class LLReport
                         LL.SetDataBinding(vectorDat)
                         LL.ExportOptions.Clear()
                         LL.Core.LlSetOptionString(LlOptionString.PreviewPredefinedFileName, patFileName)
-                        LL.Print(LlProject.List, vectorInterpreatationTitle, False, LlPrintMode.OutputSilent, LlBoxType.NoBox, "", False)
+                        LL.Print(LlProject.List, vectorProjectFile, False, LlPrintMode.OutputSilent, LlBoxType.NoBox, "", False)
                         createReportPreview = True
                         vectorDat.Dispose()
                     End If
