@@ -1,7 +1,7 @@
 Imports System.Threading
 
 Public Class PingWaiter
-    Private _t As New Thread(AddressOf DoPing)
+    Private _pingThread As New Thread(AddressOf DoPing)
     Private _ip As New IPInfo
     Private _createhostinfo As Boolean
     Private _ready As Boolean
@@ -19,7 +19,7 @@ Public Class PingWaiter
         _createhostinfo = requestHostInfo
 
         ' A thread starts only once, so each instance serves one start call.
-        _t.Start()
+        _pingThread.Start()
     End Sub
 
     Public ReadOnly Property Ready() As Boolean
